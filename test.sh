@@ -2,4 +2,5 @@
 # Builds the program and runs its tests under Xvfb, with a throwaway HOME for the tests' files.
 set -e
 cd "$(dirname "$0")"
-dotnet build src/RocketLeagueTweaks.vbproj
+export NUGET_PACKAGES="${NUGET_PACKAGES:-$HOME/.nuget/packages}" DOTNET_CLI_HOME="${DOTNET_CLI_HOME:-$HOME}"
+HOME=$(mktemp -d) MONO_IOMAP=all xvfb-run -a dotnet test tests/RocketLeagueTweaks.Tests.vbproj
