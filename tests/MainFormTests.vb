@@ -12,18 +12,14 @@ Public Class MainFormTests
     ''' <summary>
     ''' All 24 keys, switches mixed True and False, with ScreenPercentage twice.
     ''' </summary>
-    Shared ReadOnly Base As String = Text("[SystemSettings]", "ScreenPercentage=100.000000",
+    Shared ReadOnly Base As String = String.Join(vbCrLf, {"[SystemSettings]", "ScreenPercentage=100.000000",
         "DynamicLights=True", "LightEnvironmentShadows=False", "CompositeDynamicLights=True", "SHSecondaryLighting=False",
         "DirectionalLightmaps=True", "Distortion=False", "FilteredDistortion=True", "SpeedTreeLeaves=False",
         "SpeedTreeFronds=True", "FogVolumes=True", "FloatingPointRenderTargets=False", "OneFrameThreadLag=True",
         "AllowRadialBlur=False", "AllowSubsurfaceScattering=True", "AllowImageReflections=False",
         "AllowImageReflectionShadowing=True", "MaxFilterBlurSampleCount=8", "MaxDrawDistanceScale=0.5",
         "MaxAnisotropy=2", "AllowApexCloth=False", "bAllowFracturedDamage=True", "AllowPerFrameSleep=False",
-        "AllowPerFrameYield=True", "ScreenPercentage=85")
-
-    Shared Function Text(ParamArray lines As String()) As String
-        Return String.Join(vbCrLf, lines) & vbCrLf
-    End Function
+        "AllowPerFrameYield=True", "ScreenPercentage=85"}) & vbCrLf
 
     Shared Function Open(fileText As String) As MainForm
         Directory.CreateDirectory(Folder)
