@@ -276,7 +276,7 @@ Public Class MainForm
     Function DirSearchFile(sDir As String, FileName As String)
         Dim fName As String = ""
         For Each foundFile As String In My.Computer.FileSystem.GetFiles(sDir, FileIO.SearchOption.SearchAllSubDirectories, FileName)
-            fName &= foundFile
+            If fName = "" Then fName = foundFile
         Next
         Return fName
     End Function

@@ -49,7 +49,12 @@ Public Class MainFormTests
 
     <Fact>
     Sub LoadShowsTheFileValues()
+        ' A copy in a subfolder, with other values, is not the file that is read.
+        Dim backup = Path.Combine(Folder, "Backup")
+        Directory.CreateDirectory(backup)
+        File.WriteAllText(Path.Combine(backup, "TASystemSettings.ini"), Base.Replace("=True", "=False"))
         Dim form = Open(Base)
+        Directory.Delete(backup, True)
         For Each rb In Radios(form)
             ' rbFogVolumesT is checked when the file holds a line "FogVolumes=True".
             Dim key = rb.Name.Substring(2, rb.Name.Length - 3)
