@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.IO.TextReader
 
 ''' <summary>
 ''' The form holds one in-memory copy of the settings file in setFileData. Loading fills the
@@ -94,7 +93,6 @@ Public Class MainForm
 
                 If c.FindString = "DynamicLights=" Then
                     Dim sFindstr As String = c.FindString
-                    Dim newLines As String = Me.newLine
                     ' "DynamicLights=" also occurs inside "CompositeDynamicLights=". So the first
                     ' match is read only when the character before it is a line feed, which means
                     ' the key starts its own line. Otherwise Store keeps "" and neither radio
@@ -104,16 +102,15 @@ Public Class MainForm
                         ' The value runs from just after the key to the next CRLF. Example: key at
                         ' index 200 with length 14 and CRLF at 218 gives Substring(214, 4), such
                         ' as "True".
-                        c.Store = setFileData.Substring(setFileData.IndexOf(sFindstr) + sFindstr.Length, setFileData.IndexOf(newLines, setFileData.IndexOf(sFindstr)) - (setFileData.IndexOf(sFindstr) + sFindstr.Length))
+                        c.Store = setFileData.Substring(setFileData.IndexOf(sFindstr) + sFindstr.Length, setFileData.IndexOf(newLine, setFileData.IndexOf(sFindstr)) - (setFileData.IndexOf(sFindstr) + sFindstr.Length))
                     End If
                 ElseIf c.FindString = "ScreenPercentage=" Then
                     Dim sFindstr As String = c.FindString
-                    Dim newLines As String = Me.newLine
                     ' ScreenPercentage appears twice in the file. The search restarts one past the
                     ' first match, so the second occurrence is read. SaveScopeTB writes that same
                     ' second occurrence.
                     Dim IndexOfSP As Integer = setFileData.IndexOf(sFindstr, setFileData.IndexOf(sFindstr) + 1)
-                    c.Store = setFileData.Substring(IndexOfSP + sFindstr.Length, setFileData.IndexOf(newLines, IndexOfSP) - (IndexOfSP + sFindstr.Length))
+                    c.Store = setFileData.Substring(IndexOfSP + sFindstr.Length, setFileData.IndexOf(newLine, IndexOfSP) - (IndexOfSP + sFindstr.Length))
                 ElseIf c.FindString <> "DynamicLights=" And c.FindString <> "ScreenPercentage=" Then
                     ' All other keys are read from their first occurrence in the file.
                     c.Store = ReturnScope(setFileData, c.FindString, newLine)
