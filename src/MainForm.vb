@@ -97,8 +97,8 @@ Public Class MainForm
                     ' match is read only when the character before it is a line feed, which means
                     ' the key starts its own line. Otherwise Store keeps "" and neither radio
                     ' button gets checked.
-                    Dim testScreenPer As String = setFileData.Substring(setFileData.IndexOf(sFindstr) - 1, 1)
-                    If testScreenPer = vbLf Then
+                    Dim charBeforeKey As String = setFileData.Substring(setFileData.IndexOf(sFindstr) - 1, 1)
+                    If charBeforeKey = vbLf Then
                         ' The value runs from just after the key to the next CRLF. Example: key at
                         ' index 200 with length 14 and CRLF at 218 gives Substring(214, 4), such
                         ' as "True".
@@ -446,8 +446,8 @@ Public Class MainForm
             ' This is the same line-start check as at load. The first "DynamicLights=" is
             ' rewritten only when it begins a line, so the match inside "CompositeDynamicLights="
             ' is never changed. If the check fails, the text is left as it is.
-            Dim checkForSpecialCondition = filedata.Substring(filedata.IndexOf(findstring1) - 1, 1)
-            If checkForSpecialCondition = vbLf Then
+            Dim charBeforeKey = filedata.Substring(filedata.IndexOf(findstring1) - 1, 1)
+            If charBeforeKey = vbLf Then
                 'Finds the Substrings and assigns the variables
                 Dim output1 = filedata.Substring(0, filedata.IndexOf(findstring1))
                 Dim output2 = filedata.Substring(filedata.IndexOf(findstring2, filedata.IndexOf(findstring1)))
