@@ -239,10 +239,7 @@ Public Class MainForm
     ''' gives "4".
     ''' </summary>
     Function ReturnScope(filedata As String, findstring1 As String, findstring2 As String)
-        Dim RLOutput = ""
-
-        RLOutput = filedata.Substring((filedata.IndexOf(findstring1) + findstring1.Length), filedata.IndexOf(findstring2, filedata.IndexOf(findstring1)) - (filedata.IndexOf(findstring1) + findstring1.Length))
-        Return RLOutput
+        Return filedata.Substring((filedata.IndexOf(findstring1) + findstring1.Length), filedata.IndexOf(findstring2, filedata.IndexOf(findstring1)) - (filedata.IndexOf(findstring1) + findstring1.Length))
     End Function
 
     ''' <summary>
@@ -294,7 +291,7 @@ Public Class MainForm
         End If
     End Function
 
-    Function CheckFileExists(FilePath As String) As Object
+    Function CheckFileExists(FilePath As String) As Boolean
         Dim FileExists As String = ""
         Dim fileBool As Boolean = False
         ' Dir returns "" when nothing matches the path, and that is taken as not found.
