@@ -404,7 +404,6 @@ Public Class MainForm
             tbOutput.Text = setFileData
 
 
-            lblStatus.Text = "STATUS: Settings OUTPUTTED to textbox."
             lblStatus.Text = "STATUS: Settings outputted to textbox."
         End If
     End Sub
